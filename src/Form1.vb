@@ -155,15 +155,17 @@ Public Class Form1
         LOC_1x = wdpp_x * (MAP_1x - MAP_Ax) + LOC_Ax
         LOC_1y = wdpp_y * (MAP_1y - MAP_Ay) + LOC_Ay
 
-        ' Only the X values change sign, so the example prints "-50, 140, -486, 646".
+        ' Only the X values change sign, so the example prints "-50, 140, -486, 646". LOC_0x
+        ' keeps the unflipped value, as the Map Location Calculator stores it, and is flipped
+        ' only where it is shown.
         ' Decimal.Round sends halves to the even neighbour, so 2.5 becomes 2. If MAP_Bx equals
         ' MAP_Ax the divisor above is zero, the value is infinite or NaN, and CDec throws.
-        LOC_0x = Decimal.Round(CDec(LOC_0x), 0) * -1
+        LOC_0x = Decimal.Round(CDec(LOC_0x), 0)
         LOC_0y = Decimal.Round(CDec(LOC_0y), 0)
         LOC_1x = Decimal.Round(CDec(LOC_1x), 0) * -1
         LOC_1y = Decimal.Round(CDec(LOC_1y), 0)
 
-        TxtZoneRect.Text = LOC_0x.ToString & ", " & LOC_0y.ToString & ", " & LOC_1x.ToString & ", " & LOC_1y.ToString
+        TxtZoneRect.Text = (LOC_0x * -1).ToString & ", " & LOC_0y.ToString & ", " & LOC_1x.ToString & ", " & LOC_1y.ToString
 
         Clipboard.SetDataObject(TxtZoneRect.Text)
     End Sub
