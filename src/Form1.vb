@@ -284,14 +284,13 @@ Public Class Form1
 
     Private Sub CheckBox3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox3.CheckedChanged
         'If Box is checked re-fill textbox with that is necessary for calculation
-        Dim bln As Boolean = True
         Select Case CheckBox3.Checked
             Case False
                 TextLOC_0x.Enabled = True
                 TextLOC_0y.Enabled = True
                 TextLOC_1x.Enabled = True
                 TextLOC_1y.Enabled = True
-            Case bln
+            Case True
                 ' wdpp_x stays 0 until a calculation has run, so 0 means no ZoneRect is stored
                 ' yet. Unchecking here raises this handler again with Checked False, which
                 ' re-enables the boxes.
