@@ -250,19 +250,19 @@ Public Class Form1
             End If
 
             'Set Doubles
-            Dim ZoneRectLOCOx As Double = TextLOC_0x.Text
-            Dim ZoneRectLOCOy As Double = TextLOC_0y.Text
+            Dim ZoneRectLOC0x As Double = TextLOC_0x.Text
+            Dim ZoneRectLOC0y As Double = TextLOC_0y.Text
             Dim ZoneRectLOC1x As Double = TextLOC_1x.Text
             Dim ZoneRectLOC1y As Double = TextLOC_1y.Text
             Dim ZoneRectMAP1x As Double = TextMAP_1x.Text
 
             'Calculate Variables 
-            LOC_0x = ZoneRectLOCOx * -1
-            LOC_0y = ZoneRectLOCOy
+            LOC_0x = ZoneRectLOC0x * -1
+            LOC_0y = ZoneRectLOC0y
             ' Multiplying by -1 undoes that same sign flip, so pasting "-50, 140, -486, 646" with
             ' width 436 gives wdpp_x = 1 again. A width of 0 divides by zero.
-            wdpp_x = (ZoneRectLOC1x - ZoneRectLOCOx) / ZoneRectMAP1x * -1
-            wdpp_y = (ZoneRectLOC1y - ZoneRectLOCOy) / TextMAP_1y.Text
+            wdpp_x = (ZoneRectLOC1x - ZoneRectLOC0x) / ZoneRectMAP1x * -1
+            wdpp_y = (ZoneRectLOC1y - ZoneRectLOC0y) / TextMAP_1y.Text
         End If
 
         'Actually now calculate the pixel locations
